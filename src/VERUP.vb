@@ -307,7 +307,13 @@ Friend Class VerUP
 		For Each Folder In Folders
 			For i = 0 To 220
 				FileName = Me.Controls("_Text2_" & i).Text
-				System.IO.File.Copy(System.IO.Path.Combine(AppPath, FileName), System.IO.Path.Combine(Folder, FileName), True)
+				Try
+					System.IO.File.Copy(System.IO.Path.Combine(AppPath, FileName), System.IO.Path.Combine(Folder, FileName), True)
+				Catch ex As Exception When TypeOf ex Is System.IO.IOException Or TypeOf ex Is UnauthorizedAccessException
+					' 使用中や読み取り専用のファイルは上書きできません。
+					MsgBox("「" & System.IO.Path.Combine(Folder, FileName) & "」にコピーできませんでした。アップデートを中止します。" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
+					Exit Sub
+				End Try
 			Next i
 		Next Folder
 		MsgBox("ＤＫシステムのアップデートが完了しました。", MsgBoxStyle.Information)

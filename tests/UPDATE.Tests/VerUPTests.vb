@@ -101,6 +101,11 @@ Public Class VerUPTests
 		File.WriteAllText(Path.Combine(Target, "HELP.TXT"), "old")
 		Form.Check3.Checked = True
 		Form.Text1.Text = Target
+		' A file that the running DK system holds open can't be overwritten: a message, and the window stays.
+		Using Running As New FileStream(Path.Combine(Target, "臨床電子DK.exe"), FileMode.Create, FileAccess.Write, FileShare.Read)
+			Assert.Contains("臨床電子DK.exe", Assert.Single(Click(Form.Command1)))
+			Assert.False(Form.IsDisposed)
+		End Using
 		Dim Messages = Click(Form.Command1)
 		Assert.Equal(221, Directory.GetFiles(Target).Length)
 		For Each FileName As String In FileNames
