@@ -1152,9 +1152,9 @@ Partial Friend Class VerUP
 		Me._Text2_11.AcceptsReturn = True
 		Me._Text2_11.BackColor = System.Drawing.SystemColors.Window
 		Me._Text2_11.Cursor = System.Windows.Forms.Cursors.IBeam
-		InitializeComponentPart2()
-		InitializeComponentPart3()
-		InitializeComponentPart4()
+		InitializeControls()
+		InitializeFileList()
+		InitializeForm()
 	End Sub
 #End Region
 End Class

@@ -1,7 +1,7 @@
 Partial Class VerUP
 	Inherits System.Windows.Forms.Form
 #Region "Windows フォーム デザイナによって生成されたコード "
-	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeControls()
 		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(VerUP))
 		Me._Text2_11.ForeColor = System.Drawing.SystemColors.WindowText
 		Me._Text2_11.Location = New System.Drawing.Point(656, 296)

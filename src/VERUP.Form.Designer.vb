@@ -1,7 +1,7 @@
 Partial Class VerUP
     Inherits System.Windows.Forms.Form
 #Region "Windows フォーム デザイナで生成されたコード "
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart4()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeForm()
         Dim resources As System.ComponentModel.ComponentResourceManager
         resources = New System.ComponentModel.ComponentResourceManager(GetType(VerUP))
         Me._Text2_198.Size = New System.Drawing.Size(161, 19)

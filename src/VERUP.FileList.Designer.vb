@@ -1,7 +1,7 @@
 Partial Class VerUP
     Inherits System.Windows.Forms.Form
 #Region "Windows フォーム デザイナで生成されたコード "
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeFileList()
         Me._Text2_121.ForeColor = System.Drawing.SystemColors.WindowText
         Me._Text2_121.Location = New System.Drawing.Point(1324, 438)
         Me._Text2_121.MaxLength = 0
